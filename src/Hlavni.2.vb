@@ -1,0 +1,302 @@
+Imports System.Net
+Imports System.IO
+Partial Public Class Hlavni
+    Inherits System.Windows.Forms.Form
+
+
+    Private Sub nextMethod_Click(sender As Object, e As EventArgs) Handles nextMethod.Click
+        ' Taken from the text box before the checks so the path is logged and deleted below.
+        CestaKInstalaci = txtPatch.Text
+
+        'Pokud je zvolena plná instalace, zjisti verzi operačního systému
+        If FullInstall = True Then
+
+            'Windows 8
+            If InStr(WindowsVersion, "Windows 8") <> 0 Then
+                DetailLog("Použitá architektura pro MSSQL Server", Architektura)
+
+                'Windows 7
+            ElseIf InStr(WindowsVersion, "Windows 7") <> 0 Then
+                DetailLog("Použitá architektura pro MSSQL Server", Architektura)
+
+                'Windows Vista
+            ElseIf InStr(WindowsVersion, "Windows Vista") <> 0 Then
+                ' Blocks only on Service Pack 1 with no SQL server present; the user goes back to
+                ' the method step.
+                If ServicePack = "Service Pack 1" And MameSQL = False Then
+                    DetailLog("Chyba u operačního systému", ChybovaHlaska_ServicePack2)
+                    MsgBox(ChybovaHlaska_ServicePack2)
+                    DesignProgressStep(2)
+                    Exit Sub
+                Else
+                    DetailLog("Použitá architektura pro MSSQL Server", Architektura)
+                End If
+
+                'Windows XP
+            ElseIf InStr(WindowsVersion, "Windows XP") <> 0 Then
+                ' Any XP pack other than Service Pack 3 stops the wizard unless the SQL server is
+                ' already present.
+                If ServicePack <> "Service Pack 3" And MameSQL = False Then
+                    DetailLog("Chyba u operačního systému", ChybovaHlaska_ServicePack3)
+                    MsgBox(ChybovaHlaska_ServicePack3)
+                    DesignProgressStep(2)
+                    Exit Sub
+                Else
+                    ' XP always uses the 32-bit package, whatever architecture was detected.
+                    Architektura = 86
+                    DetailLog("Použitá architektura pro MSSQL Server", Architektura)
+                End If
+
+                'Windows Server 2008 R2
+            ElseIf InStr(WindowsVersion, "Windows Server 2008 R2") <> 0 Then
+                DetailLog("Použitá architektura pro MSSQL Server", Architektura)
+
+                'Windows Server 2008
+            ElseIf InStr(WindowsVersion, "Windows Server 2008") <> 0 Then
+                If ServicePack = "Service Pack 1" And MameSQL = False Then
+                    DetailLog("Chyba u operačního systému", ChybovaHlaska_ServicePack2)
+                    MsgBox(ChybovaHlaska_ServicePack2)
+                    DesignProgressStep(2)
+                    Exit Sub
+                Else
+                    DetailLog("Použitá architektura pro MSSQL Server", Architektura)
+                End If
+
+                'Windows Server 2012
+            ElseIf InStr(WindowsVersion, "Windows Server 2012") <> 0 Then
+                DetailLog("Použitá architektura pro MSSQL Server", Architektura)
+
+                'Windows Server 2003
+            ElseIf InStr(WindowsVersion, "Windows Server 2003") <> 0 Then
+                If ServicePack = "Service Pack 1" And MameSQL = False Then
+                    DetailLog("Chyba u operačního systému", ChybovaHlaska_ServicePack2)
+                    MsgBox(ChybovaHlaska_ServicePack2)
+                    DesignProgressStep(2)
+                    Exit Sub
+                Else
+                    DetailLog("Použitá architektura pro MSSQL Server", Architektura)
+                End If
+
+            Else
+                ' An unknown system is only logged and the wizard continues with the architecture
+                ' already detected.
+                DetailLog("Neznámá verze operačního systému", WindowsVersion)
+            End If
+        End If
+
+        ' A value of 32 is treated as 86 so both spellings select the 32-bit package.
+        If Architektura = 32 Then
+            Architektura = 86
+        End If
+
+        ' Every value other than 86, including 0, selects the 64-bit package.
+        If Architektura = 86 Then
+            AktivniLinkMSSQL = LinkMSSQL86
+        Else
+            AktivniLinkMSSQL = LinkMSSQL64
+        End If
+
+        If FullInstall = True Then
+            grpCheck.Size = New Size(510, 135)
+            DetailLogOnlyText("Zvolená Kompletní instalace")
+        Else
+            grpCheck.Size = New Size(510, 104)
+            DetailLogOnlyText("Zvolená Omezená instalace")
+        End If
+
+        'Co je již stažené a připravené
+        If MameIE = True Then
+            imgOKIE.Visible = True
+        Else
+            imgCancelIE.Visible = True
+        End If
+
+        If MamePDF = True Then
+            imgOKPDF.Visible = True
+        Else
+            imgCancelPDF.Visible = True
+        End If
+
+        If MameSQL = True Then
+            imgOKSQL.Visible = True
+        Else
+            imgCancelSQL.Visible = True
+        End If
+
+        'Zkontroluj složku instalace a pokud existuje, smaž ji
+        DetailLog("Zvolená cesta pro instalaci", CestaKInstalaci)
+        If Directory.Exists(CestaKInstalaci) Then
+            DetailLogOnlyText("Tato složka již existuje")
+            Try
+                ' Recursive delete of the whole folder; if any file is locked the wizard stops
+                ' here, before the connection test and before moving to step 3.
+                Directory.Delete(CestaKInstalaci, True)
+                DetailLogOnlyText("Složka pro instalaci smazána")
+            Catch ex As Exception
+                DetailLog("Nepodařilo se mi smazat složku pro instalaci", ex.Message)
+                MsgBox("Instalační program nemůže pokračovat. Ujistěte se, že máte zavřené všechny ostatní programy.", MsgBoxStyle.Critical)
+                Exit Sub
+            End Try
+        End If
+
+        'Otestuje, zda spojení funguje 
+        Dim vysledek As DialogResult = testconnect.ShowDialog
+        ' Any result other than OK keeps the user on this step.
+        If vysledek <> DialogResult.OK Then
+            Return
+        End If
+
+        DesignProgressStep(3)
+    End Sub
+
+    Private Sub backMethod_Click(sender As Object, e As EventArgs) Handles backMethod.Click
+        DesignProgressStep(1)
+    End Sub
+
+    Private Sub nextWelcome_Click(sender As Object, e As EventArgs) Handles nextWelcome.Click
+        DesignProgressStep(2)
+    End Sub
+
+    ''' <summary>
+    ''' Back from the check step returns to the method step (2); back from the download step returns
+    ''' to the check step (3).
+    ''' </summary>
+    Private Sub backCheck_Click(sender As Object, e As EventArgs) Handles backCheck.Click
+        DesignProgressStep(2)
+    End Sub
+
+    Private Sub nextCheck_Click(sender As Object, e As EventArgs) Handles nextCheck.Click
+        ' The SQL rows are shown only for a full install, and the group is resized to fit them.
+        If FullInstall = True Then
+            grpDownload.Size = New Size(512, 310)
+            pDownSQL.Visible = True
+            pDownSQL2.Visible = True
+        Else
+            grpDownload.Size = New Size(512, 240)
+            pDownSQL.Visible = False
+            pDownSQL2.Visible = False
+        End If
+
+        If MamePDF = True Then
+            lblDownPDF.ForeColor = Color.YellowGreen
+            lblSpeedPDF.Visible = False
+            speedPDF.Visible = False
+            ' With Maximum 1 the bar is either empty (0, missing) or full (1, present).
+            prgDownPDF.Maximum = 1
+            prgDownPDF.Value = 1
+            lblStazenoPDF.Visible = True
+            lblSizeTextPDF.Visible = False
+            lblSizePDF.Visible = False
+        Else
+            lblDownPDF.ForeColor = Color.LightCoral
+            lblSpeedPDF.Visible = True
+            speedPDF.Visible = True
+            prgDownPDF.Maximum = 1
+            prgDownPDF.Value = 0
+            lblStazenoPDF.Visible = False
+            lblSizeTextPDF.Visible = True
+            lblSizePDF.Visible = True
+            ' Bytes are divided by 1,000,000, not 1,048,576, so 52,428,800 bytes shows as "52.43
+            ' MB". A failed size check returns 0 and shows "0 MB".
+            lblSizePDF.Text = Math.Round((Convert.ToDouble(CheckSizeOnWeb(LinkPDF) / 1000000)), 2) & " MB"
+        End If
+
+        If MameIE = True Then
+            lblDownIE.ForeColor = Color.YellowGreen
+            lblSpeedIE.Visible = False
+            speedIE.Visible = False
+            prgDownIE.Maximum = 1
+            prgDownIE.Value = 1
+            lblStazenoIE.Visible = True
+            lblSizeTextIE.Visible = False
+            lblSizeIE.Visible = False
+        Else
+            lblDownIE.ForeColor = Color.LightCoral
+            lblSpeedIE.Visible = True
+            speedIE.Visible = True
+            prgDownIE.Maximum = 1
+            prgDownIE.Value = 0
+            lblStazenoIE.Visible = False
+            lblSizeTextIE.Visible = True
+            lblSizeIE.Visible = True
+            lblSizeIE.Text = Math.Round((Convert.ToDouble(CheckSizeOnWeb(LinkInternetExplorer) / 1000000)), 2) & " MB"
+        End If
+
+        If MameSQL = True Then
+            lblDownSQL.ForeColor = Color.YellowGreen
+            lblSpeedSQL.Visible = False
+            speedSQL.Visible = False
+            prgDownSQL.Maximum = 1
+            prgDownSQL.Value = 1
+            lblStazenoSQL.Visible = True
+            lblSizeTextSQL.Visible = False
+            lblSizeSQL.Visible = False
+        Else
+            lblDownSQL.ForeColor = Color.LightCoral
+            lblSpeedSQL.Visible = True
+            speedSQL.Visible = True
+            prgDownSQL.Maximum = 1
+            prgDownSQL.Value = 0
+            lblStazenoSQL.Visible = False
+            lblSizeTextSQL.Visible = True
+            lblSizeSQL.Visible = True
+            lblSizeSQL.Text = Math.Round((Convert.ToDouble(CheckSizeOnWeb(AktivniLinkMSSQL) / 1000000)), 2) & " MB"
+        End If
+
+        ' The program itself is always shown as still to be downloaded.
+        lblDownProgram.ForeColor = Color.LightCoral
+        lblSpeedProgram.Visible = True
+        speedProgram.Visible = True
+        prgDownProgram.Maximum = 1
+        prgDownProgram.Value = 0
+        lblStazenoProgram.Visible = False
+        lblSizeTextProgram.Visible = True
+        lblSizeProgram.Visible = True
+        ' The full and limited packages have separate links, so the shown size follows the chosen
+        ' install type.
+        If FullInstall = True Then
+            lblSizeProgram.Text = Math.Round((Convert.ToDouble(CheckSizeOnWeb(LinkProgram_Full) / 1000000)), 2) & " MB"
+        Else
+            lblSizeProgram.Text = Math.Round((Convert.ToDouble(CheckSizeOnWeb(LinkProgram_Omez) / 1000000)), 2) & " MB"
+        End If
+
+        DesignProgressStep(4)
+    End Sub
+
+    ''' <summary>
+    ''' Returns the Content-Length in bytes of the linked file and also stores it in Delka. On any
+    ''' failure the error is logged and the function returns 0, the Integer default.
+    ''' </summary>
+    Private Function CheckSizeOnWeb(ByVal linkAdress As String) As Integer
+        Try
+            Dim wbRes As WebRequest = WebRequest.Create(linkAdress)
+            ' With a proxy, the proxy gets its own name and password; without one, the request
+            ' uses the current Windows user's credentials.
+            If MameProxy = True Then
+                Dim ProxyAdress As New WebProxy(ProxyServer)
+                wbRes.Proxy = ProxyAdress
+                Dim NP As New NetworkCredential(ProxyJmeno, ProxyPass)
+                wbRes.Proxy.Credentials = NP
+            Else
+                wbRes.Credentials = CredentialCache.DefaultCredentials
+            End If
+            ' The cast to HttpWebResponse needs an HTTP or HTTPS link; any other scheme throws and
+            ' ends in the catch below.
+            Dim wbResponse As HttpWebResponse = wbRes.GetResponse
+            Delka = wbResponse.ContentLength
+            ' Closing right after the headers frees the connection without reading the body.
+            wbResponse.Close()
+            ' A length above Integer.MaxValue (2,147,483,647 bytes) overflows here; that exception
+            ' is caught and 0 is returned.
+            Return CInt(Delka)
+        Catch ex As Exception
+            DetailLog("Chyba! Nepodařilo se mi zkontrolovat velikost souboru na webu. Link: '" & linkAdress & "'. Chyba", ex.Message)
+        End Try
+    End Function
+
+
+    Private Sub backDownload_Click(sender As Object, e As EventArgs) Handles backDownload.Click
+        DesignProgressStep(3)
+    End Sub
+
+End Class

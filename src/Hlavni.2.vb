@@ -267,19 +267,10 @@ Partial Public Class Hlavni
     ''' Returns the Content-Length in bytes of the linked file and also stores it in Delka. On any
     ''' failure the error is logged and the function returns 0, the Integer default.
     ''' </summary>
-    Private Function CheckSizeOnWeb(ByVal linkAdress As String) As Integer
+    Friend Function CheckSizeOnWeb(ByVal linkAdress As String) As Integer
         Try
             Dim wbRes As WebRequest = WebRequest.Create(linkAdress)
-            ' With a proxy, the proxy gets its own name and password; without one, the request
-            ' uses the current Windows user's credentials.
-            If MameProxy = True Then
-                Dim ProxyAdress As New WebProxy(ProxyServer)
-                wbRes.Proxy = ProxyAdress
-                Dim NP As New NetworkCredential(ProxyJmeno, ProxyPass)
-                wbRes.Proxy.Credentials = NP
-            Else
-                wbRes.Credentials = CredentialCache.DefaultCredentials
-            End If
+            NastavProxy(wbRes)
             ' The cast to HttpWebResponse needs an HTTP or HTTPS link; any other scheme throws and
             ' ends in the catch below.
             Dim wbResponse As HttpWebResponse = wbRes.GetResponse
@@ -297,6 +288,178 @@ Partial Public Class Hlavni
 
     Private Sub backDownload_Click(sender As Object, e As EventArgs) Handles backDownload.Click
         DesignProgressStep(3)
+    End Sub
+
+    Private Sub NastavProxy(ByVal wbRes As WebRequest)
+        ' With a proxy, the proxy gets its own name and password; without one, the request
+        ' uses the current Windows user's credentials.
+        If MameProxy = True Then
+            Dim ProxyAdress As New WebProxy(ProxyServer)
+            wbRes.Proxy = ProxyAdress
+            Dim NP As New NetworkCredential(ProxyJmeno, ProxyPass)
+            wbRes.Proxy.Credentials = NP
+        Else
+            wbRes.Credentials = CredentialCache.DefaultCredentials
+        End If
+    End Sub
+
+    Private Sub nextDownload_Click(sender As Object, e As EventArgs) Handles nextDownload.Click
+        'Slozka pro instalaci (starou smazal uz krok 2)
+        Try
+            Directory.CreateDirectory(CestaKInstalaci)
+        Catch ex As Exception
+            DetailLog("Nepodařilo se mi vytvořit složku pro instalaci", ex.Message)
+            MsgBox(ErrorFolder)
+            Exit Sub
+        End Try
+
+        'Stahovani: jen to, co jeste neni nainstalovane, a nakonec program
+        Dim linkProgramu As String = If(FullInstall, LinkProgram_Full, LinkProgram_Omez)
+        nextDownload.Enabled = False
+        backDownload.Enabled = False
+        Try
+            If MamePDF = False Then Stahni(prgDownPDF, speedPDF, lblDownPDF, lblStazenoPDF, LinkPDF)
+            If MameIE = False Then Stahni(prgDownIE, speedIE, lblDownIE, lblStazenoIE, LinkInternetExplorer)
+            If FullInstall = True And MameSQL = False Then Stahni(prgDownSQL, speedSQL, lblDownSQL, lblStazenoSQL, AktivniLinkMSSQL)
+            Stahni(prgDownProgram, speedProgram, lblDownProgram, lblStazenoProgram, linkProgramu, LinkDLL, LinkUninstall)
+        Catch ex As Exception
+            DetailLog("Chyba při stahování", ex.Message)
+            MsgBox(ChybaPriStahovani)
+            nextDownload.Enabled = True
+            backDownload.Enabled = True
+            Exit Sub
+        End Try
+
+        'Instalace v poradi PDF, IE, SQL, program
+        DesignProgressStep(5)
+        pInstSQL.Visible = FullInstall
+        pInstSQL2.Visible = FullInstall
+        For Each prg As ProgressBar In {prgInstallPDF, prgInstallIE, prgInstallSQL, prgInstallProgram}
+            prg.Visible = False
+        Next
+        lblInstallPDF.Text = If(MamePDF, Nainstalovano, CekamInstall)
+        lblInstallIE.Text = If(MameIE, Nainstalovano, CekamInstall)
+        lblInstallSQL.Text = If(MameSQL, Nainstalovano, CekamInstall)
+        lblInstallProgram.Text = CekamInstall
+        Dim mameIEPred As Boolean = MameIE
+        Dim mameSQLPred As Boolean = MameSQL
+        If MamePDF = False Then Instaluj(prgInstallPDF, lblInstallPDF, LinkPDF)
+        If MameIE = False Then Instaluj(prgInstallIE, lblInstallIE, LinkInternetExplorer)
+        If FullInstall = True And MameSQL = False Then Instaluj(prgInstallSQL, lblInstallSQL, AktivniLinkMSSQL)
+        'uninstall.exe zustava ve slozce pro pozdejsi odinstalaci
+        Instaluj(prgInstallProgram, lblInstallProgram, linkProgramu, LinkDLL)
+
+        'Zaverecna kontrola
+        DesignProgressStep(6)
+        ZjistiKomponenty()
+        MameProgram = File.Exists(CestaKProgramu())
+        DetailLog("Program nainstalován", MameProgram)
+        imgPDFok.Visible = MamePDF
+        imgPDFcancel.Visible = Not MamePDF
+        imgIEok.Visible = MameIE
+        imgIEcancel.Visible = Not MameIE
+        imgSQLok.Visible = MameSQL
+        imgSQLcancel.Visible = Not MameSQL
+        panelFSQL.Visible = FullInstall
+        imgProgramOK.Visible = MameProgram
+        imgProgramCancel.Visible = Not MameProgram
+
+        Dim chybi As String = ""
+        If MamePDF = False Then chybi &= ", " & lblInstallPPDF.Text
+        If MameIE = False Then chybi &= ", " & lblInstallPIE.Text
+        If FullInstall = True And MameSQL = False Then chybi &= ", " & lblInstallPSQL.Text
+        If MameProgram = False Then chybi &= ", " & JmenoProgramu
+        lblError.Text = ""
+        If chybi <> "" Then
+            lblError.Text = If(PouzivanyJazyk = "CZ", "Nenainstalováno: ", "Not installed: ") & chybi.Substring(2) & vbCrLf
+        End If
+        If (MameIE And Not mameIEPred) Or (FullInstall And MameSQL And Not mameSQLPred) Then
+            lblError.Text &= RestartNeed
+        End If
+        lblError.Visible = (lblError.Text <> "")
+        DetailLog("Výsledek kontroly", lblError.Text)
+    End Sub
+
+    'Stahne soubory do slozky instalace; radek ukazuje prubeh a rychlost, na konci "Stazeno"
+    Private Sub Stahni(ByVal prg As ProgressBar, ByVal rychlost As Label, ByVal radek As Label, ByVal hotovo As Label, ByVal ParamArray linky() As String)
+        For Each link As String In linky
+            s = link.Split("/"c)
+            DetailLog("Stahuji", link)
+            WReq = WebRequest.Create(link)
+            NastavProxy(WReq)
+            WRes = WReq.GetResponse
+            Using WRes
+                Delka = WRes.ContentLength
+                prg.Maximum = CInt(Delka)
+                prg.Value = 0
+                pozice = 0
+                last = 0
+                lastUpdate = Now
+                buffe = New Byte(8191) {}
+                StreamFile = New FileStream(Path.Combine(CestaKInstalaci, s(s.Length - 1)), FileMode.Create)
+                Using StreamFile
+                    Dim odpoved As Stream = WRes.GetResponseStream
+                    Dim precteno As Integer = odpoved.Read(buffe, 0, buffe.Length)
+                    Do While precteno > 0
+                        StreamFile.Write(buffe, 0, precteno)
+                        pozice += precteno
+                        prg.Value = CInt(pozice)
+                        If (Now - lastUpdate).TotalSeconds >= 1 Then
+                            rychlost.Text = Math.Round((pozice - last) / 1000 / (Now - lastUpdate).TotalSeconds) & " kb/s"
+                            last = pozice
+                            lastUpdate = Now
+                        End If
+                        Application.DoEvents()
+                        precteno = odpoved.Read(buffe, 0, buffe.Length)
+                    Loop
+                End Using
+            End Using
+            DetailLog("Staženo", s(s.Length - 1))
+        Next
+        radek.ForeColor = Color.YellowGreen
+        For Each popisek As Control In hotovo.Parent.Controls
+            popisek.Visible = popisek Is hotovo
+        Next
+    End Sub
+
+    'Spusti stazene instalacky ze slozky instalace a pocka na ne; okno pritom reaguje
+    Private Sub Instaluj(ByVal prg As ProgressBar, ByVal popisek As Label, ByVal ParamArray linky() As String)
+        popisek.Text = Instaluji
+        prg.Visible = True
+        For Each link As String In linky
+            s = link.Split("/"c)
+            DetailLog("Spouštím instalaci", s(s.Length - 1))
+            Try
+                Dim proces As Process = Process.Start(New ProcessStartInfo(Path.Combine(CestaKInstalaci, s(s.Length - 1))) With {.WorkingDirectory = CestaKInstalaci})
+                Do Until proces.HasExited
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                Loop
+                DetailLog("Instalace skončila s kódem", proces.ExitCode)
+            Catch ex As Exception
+                DetailLog("Chyba při instalaci", ex.Message)
+            End Try
+        Next
+        prg.Visible = False
+        popisek.Text = DokoncenInstall
+    End Sub
+
+    Private Function CestaKProgramu() As String
+        Return Path.Combine(CestaKInstalaci, If(FullInstall, JmenoProgramu, JmenoSouboruProOmezenouVerzi) & ".exe")
+    End Function
+
+    Private Sub buttonFinish_Click(sender As Object, e As EventArgs) Handles buttonFinish.Click
+        If chkFOtevrit.Checked Then
+            DetailLog("Otevírám složku", CestaKInstalaci)
+            Process.Start("explorer.exe", CestaKInstalaci)
+        End If
+        If chkFPortex.Checked And MameProgram Then
+            DetailLog("Spouštím program", CestaKProgramu())
+            Process.Start(New ProcessStartInfo(CestaKProgramu()) With {.WorkingDirectory = CestaKInstalaci})
+        End If
+        DetailLogOnlyText("Instalace dokončena")
+        objWriter.Close()
+        Close()
     End Sub
 
 End Class

@@ -399,19 +399,25 @@ Partial Public Class Hlavni
                 StreamFile = New FileStream(Path.Combine(CestaKInstalaci, s(s.Length - 1)), FileMode.Create)
                 Using StreamFile
                     Dim odpoved As Stream = WRes.GetResponseStream
+                    Dim obnova As DateTime = Now
                     Dim precteno As Integer = odpoved.Read(buffe, 0, buffe.Length)
                     Do While precteno > 0
                         StreamFile.Write(buffe, 0, precteno)
                         pozice += precteno
-                        prg.Value = CInt(pozice)
+                        'Okno se obnovuje desetkrat za sekundu, ne po kazdem bloku: prekresleni je pomale
+                        If (Now - obnova).TotalSeconds >= 0.1 Then
+                            prg.Value = CInt(pozice)
+                            Application.DoEvents()
+                            obnova = Now
+                        End If
                         If (Now - lastUpdate).TotalSeconds >= 1 Then
                             rychlost.Text = Math.Round((pozice - last) / 1000 / (Now - lastUpdate).TotalSeconds) & " kb/s"
                             last = pozice
                             lastUpdate = Now
                         End If
-                        Application.DoEvents()
                         precteno = odpoved.Read(buffe, 0, buffe.Length)
                     Loop
+                    prg.Value = CInt(pozice)
                 End Using
             End Using
             DetailLog("Staženo", s(s.Length - 1))

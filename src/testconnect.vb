@@ -32,11 +32,13 @@ Public Class testconnect
         FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         MaximizeBox = False
         MinimizeBox = False
-        StartPosition = FormStartPosition.CenterParent
+        StartPosition = FormStartPosition.CenterScreen
         Text = "Test"
     End Sub
 
-    Private Sub testconnect_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    'Pri kazdem zobrazeni (dialog se pouziva opakovane, Shown prijde jen poprve)
+    Private Sub testconnect_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        If Visible = False Then Return
         lblStav.Text = ""
         btnZrusit.Text = Hlavni.Predchozi
         pnlProxy.Visible = Hlavni.chkProxy.Checked

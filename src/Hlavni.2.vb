@@ -384,6 +384,7 @@ Partial Public Class Hlavni
     Private Sub Stahni(ByVal prg As ProgressBar, ByVal rychlost As Label, ByVal radek As Label, ByVal hotovo As Label, ByVal ParamArray linky() As String)
         For Each link As String In linky
             s = link.Split("/"c)
+            Dim soubor As String = s(s.Length - 1)
             DetailLog("Stahuji", link)
             WReq = WebRequest.Create(link)
             NastavProxy(WReq)
@@ -396,7 +397,7 @@ Partial Public Class Hlavni
                 last = 0
                 lastUpdate = Now
                 buffe = New Byte(8191) {}
-                StreamFile = New FileStream(Path.Combine(CestaKInstalaci, s(s.Length - 1)), FileMode.Create)
+                StreamFile = New FileStream(Path.Combine(CestaKInstalaci, soubor), FileMode.Create)
                 Using StreamFile
                     Dim odpoved As Stream = WRes.GetResponseStream
                     Dim obnova As DateTime = Now
@@ -420,7 +421,7 @@ Partial Public Class Hlavni
                     prg.Value = CInt(pozice)
                 End Using
             End Using
-            DetailLog("Staženo", s(s.Length - 1))
+            DetailLog("Staženo", soubor)
         Next
         radek.ForeColor = Color.YellowGreen
         For Each popisek As Control In hotovo.Parent.Controls
@@ -434,9 +435,10 @@ Partial Public Class Hlavni
         prg.Visible = True
         For Each link As String In linky
             s = link.Split("/"c)
-            DetailLog("Spouštím instalaci", s(s.Length - 1))
+            Dim soubor As String = s(s.Length - 1)
+            DetailLog("Spouštím instalaci", soubor)
             Try
-                Dim proces As Process = Process.Start(New ProcessStartInfo(Path.Combine(CestaKInstalaci, s(s.Length - 1))) With {.WorkingDirectory = CestaKInstalaci})
+                Dim proces As Process = Process.Start(New ProcessStartInfo(Path.Combine(CestaKInstalaci, soubor)) With {.WorkingDirectory = CestaKInstalaci})
                 Do Until proces.HasExited
                     Application.DoEvents()
                     Threading.Thread.Sleep(50)

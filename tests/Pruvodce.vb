@@ -101,7 +101,7 @@ Public Class Pruvodce
 
     Public Sub Dispose() Implements IDisposable.Dispose
         ZastavServer()
-        If Okno.objWriter.BaseStream IsNot Nothing Then Okno.objWriter.Close()
+        Okno.objWriter.Close()
         My.MyProject.Forms.testconnect = Nothing
         My.MyProject.Forms.Hlavni = Nothing
         Directory.Delete(Slozka, True)

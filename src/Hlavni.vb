@@ -299,7 +299,7 @@ Partial Public Class Hlavni
         If MsgBox(UkoncitText, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             DetailLogOnlyText("Instalace ukončena uživatelem")
             objWriter.Close()
-            Close()
+            End
         End If
     End Sub
 

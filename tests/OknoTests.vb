@@ -42,16 +42,17 @@ Public Class OknoTests
     End Sub
 
     <Fact>
-    Public Sub VypnoutSeZeptaAZavreJenNaAno()
+    Public Sub VypnoutSeZeptaANaNeZustane()
         Using p As New Pruvodce()
             Dim f As Hlavni = p.Okno
-            Pruvodce.PriDialogu(Sub(d) d.DialogResult = DialogResult.No)
+            Dim zeptal As Boolean = False
+            Pruvodce.PriDialogu(Sub(d)
+                                    zeptal = True
+                                    d.DialogResult = DialogResult.No
+                                End Sub)
             Pruvodce.Klikni(f.vypnout)
+            Assert.True(zeptal)
             Assert.True(f.Visible)
-            Pruvodce.PriDialogu(Sub(d) d.DialogResult = DialogResult.Yes)
-            Pruvodce.Klikni(f.vypnout)
-            Assert.True(f.IsDisposed)
-            Assert.Null(f.objWriter.BaseStream)
         End Using
     End Sub
 

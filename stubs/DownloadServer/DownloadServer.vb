@@ -31,9 +31,10 @@ Module DownloadServer
                     Odpovez(proud, "404 Not Found", 0)
                     Return
                 End If
-                Dim data As Byte() = File.ReadAllBytes(soubor)
-                Odpovez(proud, "200 OK", data.Length)
-                If pozadavek(0) = "GET" Then proud.Write(data, 0, data.Length)
+                Using data As FileStream = File.OpenRead(soubor)
+                    Odpovez(proud, "200 OK", data.Length)
+                    If pozadavek(0) = "GET" Then data.CopyTo(proud)
+                End Using
             End Using
         Catch ex As IOException
             'Klient zavrel spojeni driv (napr. zjistoval jen velikost)

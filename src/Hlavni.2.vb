@@ -21,9 +21,9 @@ Partial Public Class Hlavni
 
                 'Windows Vista
             ElseIf InStr(WindowsVersion, "Windows Vista") <> 0 Then
-                ' Blocks only on Service Pack 1 with no SQL server present; the user goes back to
-                ' the method step.
-                If ServicePack = "Service Pack 1" And MameSQL = False Then
+                ' Any Vista pack other than Service Pack 2 stops the wizard unless the SQL server is
+                ' already present; the user goes back to the method step.
+                If ServicePack <> "Service Pack 2" And MameSQL = False Then
                     DetailLog("Chyba u operačního systému", ChybovaHlaska_ServicePack2)
                     MsgBox(ChybovaHlaska_ServicePack2)
                     DesignProgressStep(2)
@@ -53,7 +53,7 @@ Partial Public Class Hlavni
 
                 'Windows Server 2008
             ElseIf InStr(WindowsVersion, "Windows Server 2008") <> 0 Then
-                If ServicePack = "Service Pack 1" And MameSQL = False Then
+                If ServicePack <> "Service Pack 2" And MameSQL = False Then
                     DetailLog("Chyba u operačního systému", ChybovaHlaska_ServicePack2)
                     MsgBox(ChybovaHlaska_ServicePack2)
                     DesignProgressStep(2)
@@ -68,7 +68,7 @@ Partial Public Class Hlavni
 
                 'Windows Server 2003
             ElseIf InStr(WindowsVersion, "Windows Server 2003") <> 0 Then
-                If ServicePack = "Service Pack 1" And MameSQL = False Then
+                If ServicePack <> "Service Pack 2" And MameSQL = False Then
                     DetailLog("Chyba u operačního systému", ChybovaHlaska_ServicePack2)
                     MsgBox(ChybovaHlaska_ServicePack2)
                     DesignProgressStep(2)
@@ -123,10 +123,13 @@ Partial Public Class Hlavni
             imgCancelSQL.Visible = True
         End If
 
-        'Zkontroluj složku instalace a pokud existuje, smaž ji
+        'Zkontroluj složku instalace a pokud existuje a uživatel souhlasí, smaž ji
         DetailLog("Zvolená cesta pro instalaci", CestaKInstalaci)
         If Directory.Exists(CestaKInstalaci) Then
             DetailLogOnlyText("Tato složka již existuje")
+            If MsgBox(If(PouzivanyJazyk = "CZ", "Složka " & CestaKInstalaci & " již existuje. Smazat ji i s celým obsahem?", "The folder " & CestaKInstalaci & " already exists. Delete it with all its contents?"), MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then
+                Exit Sub
+            End If
             Try
                 ' Recursive delete of the whole folder; if any file is locked the wizard stops
                 ' here, before the connection test and before moving to step 3.

@@ -55,6 +55,12 @@ Public Class KrokyTests
             p.Sluzba("ie/ie9.exe", 1500000)
             Assert.True(f.FullInstall)
             f.nextWelcome.PerformClick()
+            'Slozka se smaze jen na Ano; na Ne zustane i s obsahem a pruvodce na kroku 2
+            Pruvodce.PriDialogu(Sub(d) d.DialogResult = DialogResult.No)
+            f.nextMethod.PerformClick()
+            Assert.Equal(2, f.CisloProgresiku)
+            Assert.True(File.Exists(Path.Combine(f.txtPatch.Text, "stary.txt")))
+            Pruvodce.PriDialogu(Sub(d) d.DialogResult = DialogResult.Yes)
             f.nextMethod.PerformClick()
             Assert.Equal(3, f.CisloProgresiku)
             Assert.False(Directory.Exists(f.txtPatch.Text))

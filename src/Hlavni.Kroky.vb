@@ -272,11 +272,11 @@ Partial Public Class Hlavni
     ''' </summary>
     Friend Function CheckSizeOnWeb(ByVal linkAdress As String) As Integer
         Try
-            Dim wbRes As WebRequest = WebRequest.Create(linkAdress)
-            NastavProxy(wbRes)
+            Dim wbReq As WebRequest = WebRequest.Create(linkAdress)
+            NastavProxy(wbReq)
             ' The cast to HttpWebResponse needs an HTTP or HTTPS link; any other scheme throws and
             ' ends in the catch below.
-            Dim wbResponse As HttpWebResponse = wbRes.GetResponse
+            Dim wbResponse As HttpWebResponse = wbReq.GetResponse
             Delka = wbResponse.ContentLength
             ' Closing right after the headers frees the connection without reading the body.
             wbResponse.Close()
@@ -293,16 +293,14 @@ Partial Public Class Hlavni
         DesignProgressStep(3)
     End Sub
 
-    Private Sub NastavProxy(ByVal wbRes As WebRequest)
+    Private Sub NastavProxy(ByVal wbReq As WebRequest)
         ' With a proxy, the proxy gets its own name and password; without one, the request
         ' uses the current Windows user's credentials.
         If MameProxy = True Then
-            Dim ProxyAdress As New WebProxy(ProxyServer)
-            wbRes.Proxy = ProxyAdress
-            Dim NP As New NetworkCredential(ProxyJmeno, ProxyPass)
-            wbRes.Proxy.Credentials = NP
+            wbReq.Proxy = New WebProxy(ProxyServer)
+            wbReq.Proxy.Credentials = New NetworkCredential(ProxyJmeno, ProxyPass)
         Else
-            wbRes.Credentials = CredentialCache.DefaultCredentials
+            wbReq.Credentials = CredentialCache.DefaultCredentials
         End If
     End Sub
 

@@ -143,9 +143,8 @@ Partial Public Class Hlavni
         End If
 
         'Otestuje, zda spojení funguje 
-        Dim vysledek As DialogResult = testconnect.ShowDialog
         ' Any result other than OK keeps the user on this step.
-        If vysledek <> DialogResult.OK Then
+        If testconnect.ShowDialog <> DialogResult.OK Then
             Return
         End If
 
@@ -201,7 +200,7 @@ Partial Public Class Hlavni
             lblSizePDF.Visible = True
             ' Bytes are divided by 1,000,000, not 1,048,576, so 52,428,800 bytes shows as "52.43
             ' MB". A failed size check returns 0 and shows "0 MB".
-            lblSizePDF.Text = Math.Round((Convert.ToDouble(CheckSizeOnWeb(LinkPDF) / 1000000)), 2) & " MB"
+            lblSizePDF.Text = Math.Round(CheckSizeOnWeb(LinkPDF) / 1000000, 2) & " MB"
         End If
 
         If MameIE = True Then
@@ -222,7 +221,7 @@ Partial Public Class Hlavni
             lblStazenoIE.Visible = False
             lblSizeTextIE.Visible = True
             lblSizeIE.Visible = True
-            lblSizeIE.Text = Math.Round((Convert.ToDouble(CheckSizeOnWeb(LinkInternetExplorer) / 1000000)), 2) & " MB"
+            lblSizeIE.Text = Math.Round(CheckSizeOnWeb(LinkInternetExplorer) / 1000000, 2) & " MB"
         End If
 
         If MameSQL = True Then
@@ -243,7 +242,7 @@ Partial Public Class Hlavni
             lblStazenoSQL.Visible = False
             lblSizeTextSQL.Visible = True
             lblSizeSQL.Visible = True
-            lblSizeSQL.Text = Math.Round((Convert.ToDouble(CheckSizeOnWeb(AktivniLinkMSSQL) / 1000000)), 2) & " MB"
+            lblSizeSQL.Text = Math.Round(CheckSizeOnWeb(AktivniLinkMSSQL) / 1000000, 2) & " MB"
         End If
 
         ' The program itself is always shown as still to be downloaded.
@@ -258,9 +257,9 @@ Partial Public Class Hlavni
         ' The full and limited packages have separate links, so the shown size follows the chosen
         ' install type.
         If FullInstall = True Then
-            lblSizeProgram.Text = Math.Round((Convert.ToDouble(CheckSizeOnWeb(LinkProgram_Full) / 1000000)), 2) & " MB"
+            lblSizeProgram.Text = Math.Round(CheckSizeOnWeb(LinkProgram_Full) / 1000000, 2) & " MB"
         Else
-            lblSizeProgram.Text = Math.Round((Convert.ToDouble(CheckSizeOnWeb(LinkProgram_Omez) / 1000000)), 2) & " MB"
+            lblSizeProgram.Text = Math.Round(CheckSizeOnWeb(LinkProgram_Omez) / 1000000, 2) & " MB"
         End If
 
         DesignProgressStep(4)

@@ -383,8 +383,8 @@ Partial Public Class Hlavni
     'Stahne soubory do slozky instalace; radek ukazuje prubeh a rychlost, na konci "Stazeno"
     Private Sub Stahni(ByVal prg As ProgressBar, ByVal rychlost As Label, ByVal radek As Label, ByVal hotovo As Label, ByVal ParamArray linky() As String)
         For Each link As String In linky
-            s = link.Split("/"c)
-            Dim soubor As String = s(s.Length - 1)
+            castiLinku = link.Split("/"c)
+            Dim soubor As String = castiLinku(castiLinku.Length - 1)
             DetailLog("Stahuji", link)
             WReq = WebRequest.Create(link)
             NastavProxy(WReq)
@@ -396,14 +396,14 @@ Partial Public Class Hlavni
                 pozice = 0
                 last = 0
                 lastUpdate = Now
-                buffe = New Byte(8191) {}
+                buffer = New Byte(8191) {}
                 StreamFile = New FileStream(Path.Combine(CestaKInstalaci, soubor), FileMode.Create)
                 Using StreamFile
                     Dim odpoved As Stream = WRes.GetResponseStream
                     Dim obnova As DateTime = Now
-                    Dim precteno As Integer = odpoved.Read(buffe, 0, buffe.Length)
+                    Dim precteno As Integer = odpoved.Read(buffer, 0, buffer.Length)
                     Do While precteno > 0
-                        StreamFile.Write(buffe, 0, precteno)
+                        StreamFile.Write(buffer, 0, precteno)
                         pozice += precteno
                         'Okno se obnovuje desetkrat za sekundu, ne po kazdem bloku: prekresleni je pomale
                         If (Now - obnova).TotalSeconds >= 0.1 Then
@@ -416,7 +416,7 @@ Partial Public Class Hlavni
                             last = pozice
                             lastUpdate = Now
                         End If
-                        precteno = odpoved.Read(buffe, 0, buffe.Length)
+                        precteno = odpoved.Read(buffer, 0, buffer.Length)
                     Loop
                     prg.Value = CInt(pozice)
                 End Using
@@ -434,8 +434,8 @@ Partial Public Class Hlavni
         popisek.Text = Instaluji
         prg.Visible = True
         For Each link As String In linky
-            s = link.Split("/"c)
-            Dim soubor As String = s(s.Length - 1)
+            castiLinku = link.Split("/"c)
+            Dim soubor As String = castiLinku(castiLinku.Length - 1)
             DetailLog("Spouštím instalaci", soubor)
             Try
                 Dim proces As Process = Process.Start(New ProcessStartInfo(Path.Combine(CestaKInstalaci, soubor)) With {.WorkingDirectory = CestaKInstalaci})

@@ -101,10 +101,10 @@ Partial Public Class Hlavni
     Public Delka As Long
     Public pozice As Long
     Public zbytek As Integer
-    Public buffe As Byte()
+    Public buffer As Byte()
     Public kroku As Integer
     Public last As Long = 0
-    Public s As String()
+    Public castiLinku As String()
     Public lastUpdate As DateTime
 #End Region
 
